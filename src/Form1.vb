@@ -51,6 +51,13 @@ Public Class Form1
         FullText.SelectAll()
     End Sub
 
+    Private Sub Help()
+        MessageBox.Show("File: start a new text, open a text file, save the text to a file, or close DigitType." & vbCrLf &
+                        "Edit: undo, redo, cut, copy, paste, select all, or change the preferences." & vbCrLf &
+                        "Text: set the text colour, the font, or the background colour." & vbCrLf &
+                        "Help: show this help, or the version of DigitType.", "DigitType Help")
+    End Sub
+
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
         Open()
     End Sub
@@ -156,6 +163,46 @@ Public Class Form1
 
     Private Sub MenuItem42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem42.Click
         About_DigitType.Show()
+    End Sub
+
+    Private Sub MenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem17.Click
+        New1()
+    End Sub
+
+    Private Sub MenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem18.Click
+        Open()
+    End Sub
+
+    Private Sub MenuItem19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem19.Click
+        Save()
+    End Sub
+
+    Private Sub MenuItem21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem21.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CutToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CutToolStripButton.Click
+        Cut()
+    End Sub
+
+    Private Sub CopyToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripButton.Click
+        Copy()
+    End Sub
+
+    Private Sub PasteToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteToolStripButton.Click
+        Paste()
+    End Sub
+
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+        About_DigitType.Show()
+    End Sub
+
+    Private Sub MenuItem41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem41.Click
+        Help()
+    End Sub
+
+    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
+        Help()
     End Sub
 
     Private Sub StatusBar1_PanelClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.StatusBarPanelClickEventArgs) Handles StatusBar1.PanelClick
