@@ -8,7 +8,7 @@ Public Class Form1Tests
     Implements IDisposable
 
     Private ReadOnly Main As DigitType.Form1 = DigitType.My.Forms.Form1
-    Private ReadOnly File As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
+    Private ReadOnly ChosenFile As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
 
     Public Sub New()
         Main.Show()
@@ -18,7 +18,7 @@ Public Class Form1Tests
         For Each form In Application.OpenForms.Cast(Of Form)().ToList()
             form.Dispose()
         Next
-        IO.File.Delete(File)
+        IO.File.Delete(ChosenFile)
     End Sub
 
     <Fact>
@@ -32,8 +32,8 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub OpenLoadsTheChosenFileAndCancelKeepsTheText()
-        IO.File.WriteAllText(File, "from the file")
-        Main.OpenFileDialog1.FileName = File
+        IO.File.WriteAllText(ChosenFile, "from the file")
+        Main.OpenFileDialog1.FileName = ChosenFile
         For Each entry As Action In New Action() {AddressOf Main.OpenToolStripButton.PerformClick, AddressOf Main.MenuItem18.PerformClick}
             Main.FullText.Text = "before"
             Answer(False)
@@ -47,13 +47,13 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub SaveOverwritesTheChosenFile()
-        Main.SaveFileDialog1.FileName = File
+        Main.SaveFileDialog1.FileName = ChosenFile
         For Each entry As Action In New Action() {AddressOf Main.SaveToolStripButton.PerformClick, AddressOf Main.MenuItem19.PerformClick}
-            IO.File.WriteAllText(File, "an older and longer text")
+            IO.File.WriteAllText(ChosenFile, "an older and longer text")
             Main.FullText.Text = "typed"
             Answer(True, Sub() Answer(True)) ' the file dialog, then its prompt to overwrite
             entry()
-            Assert.Equal("typed", IO.File.ReadAllText(File))
+            Assert.Equal("typed", IO.File.ReadAllText(ChosenFile))
         Next
     End Sub
 
