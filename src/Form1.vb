@@ -128,7 +128,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub RichTextBox1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FullText.MouseClick
+    Private Sub FullText_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles FullText.MouseClick
         ' Assigning the same menu on every click changes nothing after the first. The context menu
         ' appears only once the box has been clicked.
         FullText.ContextMenu = ContextMenu1
